@@ -223,6 +223,7 @@ Public Class basic
     Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
         Dim x As Decimal
         x = txtinput.Text
+        Clipboard.SetText(x)
 
 
     End Sub
