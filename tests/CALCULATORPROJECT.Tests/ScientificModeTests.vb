@@ -1,0 +1,111 @@
+Public Class ScientificModeTests
+
+    <Fact>
+    Public Sub NumberEntry_TakesOnePointAndOneOfEachBracket()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Press(scientific, "btn0", "btnp1", "btnp1", "btn1", "btncoma", "btncoma", "btn5", "btnp2", "btnp2")
+                Assert.Equal("0(1.5)", Display(scientific))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Operators_ThenEquals_ChainTheirResults_AndClearEntryResets()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Press(scientific, "btn6", "btnadd", "Button2", "btnequal", "btnequal")
+                Assert.Equal("9", Display(scientific))
+                Press(scientific, "btnsub", "btn4", "btnequal")
+                Assert.Equal("5", Display(scientific))
+                Press(scientific, "btnmulti", "Button2", "btnequal")
+                Assert.Equal("15", Display(scientific))
+                Press(scientific, "btndiv", "btn5", "btnequal")
+                Assert.Equal("3", Display(scientific))
+                Press(scientific, "btndiv", "btn0", "btnequal")
+                Assert.Equal("ERROR", Display(scientific))
+                Press(scientific, "BTNCE")
+                Assert.Equal("0", Display(scientific))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FunctionKeys_WorkOnTheDisplayedNumber()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Dim keyOn = Function(entry As String, key As String) As String
+                                scientific.txtinput.Text = entry
+                                Press(scientific, key)
+                                Return Display(scientific)
+                            End Function
+                Assert.Equal(3, CDbl(keyOn("1000", "btnlog")), 10)
+                Assert.Equal(Math.Log(10), CDbl(keyOn("10", "btnln")), 10)
+                Assert.Equal(Math.Sin(1), CDbl(keyOn("1", "btnsin")), 10)
+                Assert.Equal(Math.Cos(1), CDbl(keyOn("1", "btncos")), 10)
+                Assert.Equal(Math.Tan(1), CDbl(keyOn("1", "btntan")), 10)
+                Assert.Equal("4", keyOn("16", "btnsqrtt"))
+                Assert.Equal("120", keyOn("5", "btnx"))
+                Assert.Equal("1", keyOn("0", "btnx"))
+                Assert.Equal("25", keyOn("0.25", "btnpercent"))
+                Assert.Equal("3.14", keyOn("0", "btnpii"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tan90_ShowsTheAsymptote()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Press(scientific, "btn9", "btn0")
+                Assert.Equal({"asymptote"}, Messages(Sub() Press(scientific, "btntan")))
+                Assert.Equal("asympotote", Display(scientific))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Power_TakesTheBaseThenTheExponent()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Press(scientific, "btn2", "btnpow", "BTNCE", "Button2", "btnpow")
+                Assert.Equal("8", Display(scientific))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ans_SavesOnceThenRecalls()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Press(scientific, "btn7")
+                Assert.Equal({"Answer successfully saved"}, Messages(Sub() Press(scientific, "btnans")))
+                Press(scientific, "BTNCE", "btn4")
+                Assert.Empty(Messages(Sub() Press(scientific, "btnans")))
+                Assert.Equal("7", Display(scientific))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ViewMenu_OpensTheOtherModes()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Menu(scientific, "StatsticsToolStripMenuItem")
+                Assert.True(Forms.Statistics.Visible)
+                Menu(scientific, "ProgramingModeToolStripMenuItem")
+                Assert.True(Forms.Statis.Visible)
+                Menu(scientific, "BasicModeToolStripMenuItem")
+                Assert.True(Forms.basic.Visible)
+                Assert.False(scientific.Visible)
+            End Sub)
+    End Sub
+End Class
