@@ -44,28 +44,33 @@ Public Class basic
 
     ''' <summary>
     ''' Does nothing unless an operator key was pressed since the last result. The display text is
-    ''' converted to Decimal implicitly, so it must hold a number when this runs.
+    ''' converted to Decimal implicitly, so it must hold a number when this runs. A result beyond
+    ''' Decimal's range shows ERROR.
     ''' </summary>
     Private Sub btnequal_Click(sender As Object, e As EventArgs) Handles btnequal.Click
         If Operator_selector Then
             Num2 = txtinput.Text
-            If Operators = 1 Then
-                txtinput.Text = Num1 + Num2
-            ElseIf Operators = 2 Then
-                txtinput.Text = Num1 - Num2
-            ElseIf Operators = 3 Then
-                txtinput.Text = Num1 * Num2
-            Else
-                ' Decimal division by zero throws, so the zero divisor is caught here and the
-                ' display shows text instead of a number.
-                If Num2 = 0 Then
-                    txtinput.Text = "ERROR"
+            Try
+                If Operators = 1 Then
+                    txtinput.Text = Num1 + Num2
+                ElseIf Operators = 2 Then
+                    txtinput.Text = Num1 - Num2
+                ElseIf Operators = 3 Then
+                    txtinput.Text = Num1 * Num2
                 Else
-                    ' Decimal keeps about 28 significant digits, so 1 / 3 shows as
-                    ' 0.3333333333333333333333333333.
-                    txtinput.Text = Num1 / Num2
+                    ' Decimal division by zero throws, so the zero divisor is caught here and the
+                    ' display shows text instead of a number.
+                    If Num2 = 0 Then
+                        txtinput.Text = "ERROR"
+                    Else
+                        ' Decimal keeps about 28 significant digits, so 1 / 3 shows as
+                        ' 0.3333333333333333333333333333.
+                        txtinput.Text = Num1 / Num2
+                    End If
                 End If
-            End If
+            Catch ex As OverflowException
+                txtinput.Text = "ERROR"
+            End Try
 
             ' Clearing the flag makes a second press of = a no-op. The result stays on screen, so
             ' the next operator key takes it as its first operand.
@@ -162,9 +167,9 @@ Public Class basic
     End Sub
 
     Private Sub btnadd_Click(sender As Object, e As EventArgs) Handles btnadd.Click
-        ' The display becomes the first operand, and the display is reset to "0" so the next digit
-        ' replaces it rather than appending.
-        Num1 = txtinput.Text
+        ' The display becomes the first operand, or 0 when it holds no number such as ERROR, and the
+        ' display is reset to "0" so the next digit replaces it rather than appending.
+        Decimal.TryParse(txtinput.Text, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 1
@@ -191,21 +196,21 @@ Public Class basic
     End Sub
 
     Private Sub btnsub_Click(sender As Object, e As EventArgs) Handles btnsub.Click
-        Num1 = txtinput.Text
+        Decimal.TryParse(txtinput.Text, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 2
     End Sub
 
     Private Sub btnmulti_Click(sender As Object, e As EventArgs) Handles btnmulti.Click
-        Num1 = txtinput.Text
+        Decimal.TryParse(txtinput.Text, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 3
     End Sub
 
     Private Sub btndiv_Click(sender As Object, e As EventArgs) Handles btndiv.Click
-        Num1 = txtinput.Text
+        Decimal.TryParse(txtinput.Text, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 4
@@ -222,8 +227,9 @@ Public Class basic
 
     Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
         Dim x As Decimal
-        x = txtinput.Text
-        Clipboard.SetText(x)
+        If Decimal.TryParse(txtinput.Text, x) Then
+            Clipboard.SetText(x)
+        End If
 
 
     End Sub

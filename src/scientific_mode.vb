@@ -6,16 +6,19 @@ Public Class scientific_mode
     ''' </summary>
     Dim Operators As Integer
     Dim Operator_selector As Boolean
+    Dim Power_selector As Boolean
     Private Sub AbotToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AbotToolStripMenuItem.Click
 
     End Sub
 
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles btnans.Click
         ' An ans of zero means nothing is saved yet. The first click stores the display, and later
-        ' clicks recall it. Saving a displayed 0 leaves the answer unsaved.
+        ' clicks recall it. Saving a displayed 0, or text that is not a number, leaves the answer
+        ' unsaved.
         If ans = 0 Then
-            ans = txtinput.Text
-            MessageBox.Show("Answer successfully saved")
+            If Decimal.TryParse(txtinput.Text, Globalization.NumberStyles.Float, Nothing, ans) Then
+                MessageBox.Show("Answer successfully saved")
+            End If
         Else
             txtinput.Text = ans
         End If
@@ -27,8 +30,9 @@ Public Class scientific_mode
     End Sub
 
     Private Sub btndiv_Click(sender As Object, e As EventArgs) Handles btndiv.Click
-        ' Resetting the display to "0" lets the next digit replace it rather than append.
-        Num1 = txtinput.Text
+        ' Resetting the display to "0" lets the next digit replace it rather than append. A display
+        ' that holds no number, such as ERROR or NaN, gives 0.
+        Decimal.TryParse(txtinput.Text, Globalization.NumberStyles.Float, Nothing, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 4
@@ -133,43 +137,48 @@ Public Class scientific_mode
 
     Private Sub btnequal_Click(sender As Object, e As EventArgs) Handles btnequal.Click
         ' Equals does nothing until an operator has been chosen. Clearing the flag afterwards
-        ' stops a second press from applying the operator again.
+        ' stops a second press from applying the operator again. A result beyond Decimal's range
+        ' shows "ERROR".
         If Operator_selector = True Then
-            Num2 = txtinput.Text
-            If Operators = 1 Then
-                txtinput.Text = Num1 + Num2
-            ElseIf Operators = 2 Then
-                txtinput.Text = Num1 - Num2
-            ElseIf Operators = 3 Then
-                txtinput.Text = Num1 * Num2
-            Else
-                ' Decimal division by zero throws, so a zero divisor shows "ERROR" instead.
-                If Num2 = 0 Then
-                    txtinput.Text = "ERROR"
+            Decimal.TryParse(txtinput.Text, Globalization.NumberStyles.Float, Nothing, Num2)
+            Try
+                If Operators = 1 Then
+                    txtinput.Text = Num1 + Num2
+                ElseIf Operators = 2 Then
+                    txtinput.Text = Num1 - Num2
+                ElseIf Operators = 3 Then
+                    txtinput.Text = Num1 * Num2
                 Else
-                    txtinput.Text = Num1 / Num2
+                    ' Decimal division by zero throws, so a zero divisor shows "ERROR" instead.
+                    If Num2 = 0 Then
+                        txtinput.Text = "ERROR"
+                    Else
+                        txtinput.Text = Num1 / Num2
+                    End If
                 End If
-            End If
+            Catch ex As OverflowException
+                txtinput.Text = "ERROR"
+            End Try
             Operator_selector = False
         End If
     End Sub
 
     Private Sub btnadd_Click(sender As Object, e As EventArgs) Handles btnadd.Click
-        Num1 = txtinput.Text
+        Decimal.TryParse(txtinput.Text, Globalization.NumberStyles.Float, Nothing, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 1
     End Sub
 
     Private Sub btnsub_Click(sender As Object, e As EventArgs) Handles btnsub.Click
-        Num1 = txtinput.Text
+        Decimal.TryParse(txtinput.Text, Globalization.NumberStyles.Float, Nothing, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 2
     End Sub
 
     Private Sub btnmulti_Click(sender As Object, e As EventArgs) Handles btnmulti.Click
-        Num1 = txtinput.Text
+        Decimal.TryParse(txtinput.Text, Globalization.NumberStyles.Float, Nothing, Num1)
         txtinput.Text = "0"
         Operator_selector = True
         Operators = 3
@@ -185,16 +194,17 @@ Public Class scientific_mode
 
     Private Sub btnlog_Click(sender As Object, e As EventArgs) Handles btnlog.Click
         ' Val reads only the leading number, so "12abc" gives 12 and "" gives 0. Math.Log10
-        ' returns -Infinity for 0 and NaN for negatives.
-        Num1 = Val(txtinput.Text)
+        ' returns -Infinity for 0 and NaN for negatives. The local Num1 hides the field, so a
+        ' pending operator keeps its first operand.
+        Dim Num1 As Double = Val(txtinput.Text)
         txtinput.Text = Math.Log10(Convert.ToDouble(Num1))
     End Sub
 
     Private Sub btntan_Click(sender As Object, e As EventArgs) Handles btntan.Click
-        ' Math.Tan, Math.Sin and Math.Cos take radians. Only an exact 90 is reported as an
-        ' asymptote.
-        Num1 = Val(txtinput.Text)
-        If Num1 = 90 Then
+        ' Math.Tan, Math.Sin and Math.Cos take radians. The asymptotes lie where the cosine is zero,
+        ' which a typed number can only come within rounding of.
+        Dim Num1 As Double = Val(txtinput.Text)
+        If Math.Abs(Math.Cos(Num1)) < 1.0E-14 Then
             MessageBox.Show("asymptote")
             txtinput.Text = "asympotote"
         Else
@@ -204,22 +214,22 @@ Public Class scientific_mode
     End Sub
 
     Private Sub btnsqrtt_Click(sender As Object, e As EventArgs) Handles btnsqrtt.Click
-        Num1 = Val(txtinput.Text)
+        Dim Num1 As Double = Val(txtinput.Text)
         txtinput.Text = Math.Sqrt(Convert.ToDouble(Num1))
     End Sub
 
     Private Sub btnsin_Click(sender As Object, e As EventArgs) Handles btnsin.Click
-        Num1 = Val(txtinput.Text)
+        Dim Num1 As Double = Val(txtinput.Text)
         txtinput.Text = Math.Sin(Convert.ToDouble(Num1))
     End Sub
 
     Private Sub btncos_Click(sender As Object, e As EventArgs) Handles btncos.Click
-        Num1 = Val(txtinput.Text)
+        Dim Num1 As Double = Val(txtinput.Text)
         txtinput.Text = Math.Cos(Convert.ToDouble(Num1))
     End Sub
 
     Private Sub btnln_Click(sender As Object, e As EventArgs) Handles btnln.Click
-        Num1 = Val(txtinput.Text)
+        Dim Num1 As Double = Val(txtinput.Text)
         txtinput.Text = Math.Log(Convert.ToDouble(Num1))
     End Sub
 
@@ -257,14 +267,15 @@ Public Class scientific_mode
     End Sub
 
     ''' <summary>
-    ''' Power takes two clicks. While Num1 is zero, the first click stores the base. A later click
-    ''' reads the exponent into Num2, but only if Num2 is still zero; otherwise the earlier exponent
-    ''' is reused. Num1 is shared with the operator and function handlers, so a nonzero value left
-    ''' there becomes the base. For example, Num1 = 2 and display 3 gives 8.
+    ''' Power takes two clicks. The first click stores the base in Num1 and clears Num2. The second
+    ''' reads the exponent into Num2 and shows the power, and the next click starts a new one. For
+    ''' example, 2, a^b, CE, 3, a^b gives 8.
     ''' </summary>
     Private Sub btnsqrt_Click(sender As Object, e As EventArgs) Handles btnpow.Click
-        If Num1 = 0 Then
+        If Not Power_selector Then
             Num1 = Val(txtinput.Text)
+            Num2 = 0
+            Power_selector = True
         Else
             If Num2 = 0 Then
                 Num2 = Val(txtinput.Text)
@@ -273,6 +284,7 @@ Public Class scientific_mode
                 txtinput.Text = Math.Pow(Convert.ToDouble(Num1), Convert.ToDouble(Num2))
             End If
             txtinput.Text = Math.Pow(Convert.ToDouble(Num1), Convert.ToDouble(Num2))
+            Power_selector = False
         End If
     End Sub
 

@@ -56,6 +56,17 @@ Public Class BasicTests
                 Assert.Equal("3", Display(basic))
                 Press(basic, "btndiv", "btn0", "btnequal")
                 Assert.Equal("ERROR", Display(basic))
+                ' Text that is not a number reads as 0 when an operator key takes it.
+                Press(basic, "btn5", "btnadd")
+                Assert.Equal("0", Display(basic))
+                Press(basic, "btn3", "btnequal")
+                Assert.Equal("3", Display(basic))
+                ' A result beyond Decimal's range shows ERROR.
+                basic.txtinput.Text = "1000000000000000"
+                Press(basic, "btnmulti")
+                basic.txtinput.Text = "1000000000000000"
+                Press(basic, "btnequal")
+                Assert.Equal("ERROR", Display(basic))
             End Sub)
     End Sub
 
@@ -121,6 +132,10 @@ Public Class BasicTests
                 Dim basic = Forms.basic
                 basic.Show()
                 Press(basic, "btn9", "btn0", "btn7")
+                Menu(basic, "HistoryToolStripMenuItem")
+                Assert.Equal("907", Clipboard.GetText())
+                ' A display that holds no number copies nothing.
+                Press(basic, "btndiv", "btn0", "btnequal")
                 Menu(basic, "HistoryToolStripMenuItem")
                 Assert.Equal("907", Clipboard.GetText())
             End Sub)

@@ -27,6 +27,17 @@ Public Class ScientificModeTests
                 Assert.Equal("3", Display(scientific))
                 Press(scientific, "btndiv", "btn0", "btnequal")
                 Assert.Equal("ERROR", Display(scientific))
+                ' Text that is not a number reads as 0, at an operator key and at equals.
+                Press(scientific, "btnadd", "btn5", "btnequal")
+                Assert.Equal("5", Display(scientific))
+                Press(scientific, "btnadd", "btnlog", "btnequal")
+                Assert.Equal("5", Display(scientific))
+                ' A result beyond Decimal's range shows ERROR.
+                scientific.txtinput.Text = "1000000000000000"
+                Press(scientific, "btnmulti")
+                scientific.txtinput.Text = "1000000000000000"
+                Press(scientific, "btnequal")
+                Assert.Equal("ERROR", Display(scientific))
                 Press(scientific, "BTNCE")
                 Assert.Equal("0", Display(scientific))
             End Sub)
@@ -53,16 +64,33 @@ Public Class ScientificModeTests
                 Assert.Equal("1", keyOn("0", "btnx"))
                 Assert.Equal("25", keyOn("0.25", "btnpercent"))
                 Assert.Equal("3.14", keyOn("0", "btnpii"))
+                ' 30! is beyond Decimal's range.
+                Dim factorial = keyOn("30", "btnx")
+                Assert.Equal(Math.Log10(CDbl(factorial)), CDbl(keyOn(factorial, "btnlog")), 10)
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub Tan90_ShowsTheAsymptote()
+    Public Sub FunctionKeys_LeaveThePendingOperandAlone()
+        Ui.Run(
+            Sub()
+                Dim scientific = Forms.scientific_mode
+                scientific.Show()
+                Press(scientific, "btn6", "btnadd", "btn1", "btn0", "btn0", "btnlog", "btnequal")
+                Assert.Equal("8", Display(scientific))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tan_ShowsTheAsymptoteWhereTheCosineIsZero()
         Ui.Run(
             Sub()
                 Dim scientific = Forms.scientific_mode
                 scientific.Show()
                 Press(scientific, "btn9", "btn0")
+                Assert.Empty(Messages(Sub() Press(scientific, "btntan")))
+                Assert.Equal(Math.Tan(90), CDbl(Display(scientific)), 10)
+                scientific.txtinput.Text = "1.5707963267949"
                 Assert.Equal({"asymptote"}, Messages(Sub() Press(scientific, "btntan")))
                 Assert.Equal("asympotote", Display(scientific))
             End Sub)
@@ -76,6 +104,11 @@ Public Class ScientificModeTests
                 scientific.Show()
                 Press(scientific, "btn2", "btnpow", "BTNCE", "Button2", "btnpow")
                 Assert.Equal("8", Display(scientific))
+                ' Each power starts again from its own base and exponent.
+                Press(scientific, "BTNCE", "btn5", "btnpow", "BTNCE", "btn2", "btnpow")
+                Assert.Equal("25", Display(scientific))
+                Press(scientific, "BTNCE", "btn6", "btnadd", "btn4", "btnequal", "BTNCE", "btn2", "btnpow", "BTNCE", "btn5", "btnpow")
+                Assert.Equal("32", Display(scientific))
             End Sub)
     End Sub
 
@@ -85,7 +118,9 @@ Public Class ScientificModeTests
             Sub()
                 Dim scientific = Forms.scientific_mode
                 scientific.Show()
-                Press(scientific, "btn7")
+                scientific.txtinput.Text = "asympotote"
+                Assert.Empty(Messages(Sub() Press(scientific, "btnans")))
+                Press(scientific, "BTNCE", "btn7")
                 Assert.Equal({"Answer successfully saved"}, Messages(Sub() Press(scientific, "btnans")))
                 Press(scientific, "BTNCE", "btn4")
                 Assert.Empty(Messages(Sub() Press(scientific, "btnans")))
