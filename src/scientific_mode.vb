@@ -7,6 +7,7 @@ Public Class scientific_mode
     Dim Operators As Integer
     Dim Operator_selector As Boolean
     Dim Power_selector As Boolean
+    Dim Power_base As Double
     Private Sub AbotToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AbotToolStripMenuItem.Click
 
     End Sub
@@ -267,23 +268,23 @@ Public Class scientific_mode
     End Sub
 
     ''' <summary>
-    ''' Power takes two clicks. The first click stores the base in Num1 and clears Num2. The second
-    ''' reads the exponent into Num2 and shows the power, and the next click starts a new one. For
-    ''' example, 2, a^b, CE, 3, a^b gives 8.
+    ''' Power takes two clicks. The first click stores the base in Power_base, apart from a pending
+    ''' operator's Num1, and clears Num2. The second reads the exponent into Num2 and shows the
+    ''' power, and the next click starts a new one. For example, 2, a^b, CE, 3, a^b gives 8.
     ''' </summary>
     Private Sub btnsqrt_Click(sender As Object, e As EventArgs) Handles btnpow.Click
         If Not Power_selector Then
-            Num1 = Val(txtinput.Text)
+            Power_base = Val(txtinput.Text)
             Num2 = 0
             Power_selector = True
         Else
             If Num2 = 0 Then
                 Num2 = Val(txtinput.Text)
-                txtinput.Text = Math.Pow(Convert.ToDouble(Num1), Convert.ToDouble(Num2))
+                txtinput.Text = Math.Pow(Convert.ToDouble(Power_base), Convert.ToDouble(Num2))
             Else
-                txtinput.Text = Math.Pow(Convert.ToDouble(Num1), Convert.ToDouble(Num2))
+                txtinput.Text = Math.Pow(Convert.ToDouble(Power_base), Convert.ToDouble(Num2))
             End If
-            txtinput.Text = Math.Pow(Convert.ToDouble(Num1), Convert.ToDouble(Num2))
+            txtinput.Text = Math.Pow(Convert.ToDouble(Power_base), Convert.ToDouble(Num2))
             Power_selector = False
         End If
     End Sub

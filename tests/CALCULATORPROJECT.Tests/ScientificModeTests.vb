@@ -109,6 +109,8 @@ Public Class ScientificModeTests
                 Assert.Equal("25", Display(scientific))
                 Press(scientific, "BTNCE", "btn6", "btnadd", "btn4", "btnequal", "BTNCE", "btn2", "btnpow", "BTNCE", "btn5", "btnpow")
                 Assert.Equal("32", Display(scientific))
+                Press(scientific, "btnadd", "btn2", "btnpow", "BTNCE", "Button2", "btnpow", "btnequal")
+                Assert.Equal("40", Display(scientific))
             End Sub)
     End Sub
 
