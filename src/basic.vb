@@ -6,11 +6,11 @@ Public Class basic
     ''' </summary>
     Dim Operators As Integer
     Dim Operator_selector As Boolean
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub basic_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles txtinput.TextChanged
+    Private Sub txtinput_TextChanged(sender As Object, e As EventArgs) Handles txtinput.TextChanged
 
     End Sub
 

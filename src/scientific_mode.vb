@@ -12,7 +12,7 @@ Public Class scientific_mode
 
     End Sub
 
-    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles btnans.Click
+    Private Sub btnans_Click(sender As Object, e As EventArgs) Handles btnans.Click
         ' An ans of zero means nothing is saved yet. The first click stores the display, and later
         ' clicks recall it. Saving a displayed 0, or text that is not a number, leaves the answer
         ' unsaved.
@@ -272,7 +272,7 @@ Public Class scientific_mode
     ''' operator's Num1, and clears Num2. The second reads the exponent into Num2 and shows the
     ''' power, and the next click starts a new one. For example, 2, a^b, CE, 3, a^b gives 8.
     ''' </summary>
-    Private Sub btnsqrt_Click(sender As Object, e As EventArgs) Handles btnpow.Click
+    Private Sub btnpow_Click(sender As Object, e As EventArgs) Handles btnpow.Click
         If Not Power_selector Then
             Power_base = Val(txtinput.Text)
             Num2 = 0
