@@ -25,16 +25,16 @@ Partial Class basic
         Me.components = New System.ComponentModel.Container()
         Me.btn1 = New System.Windows.Forms.Button()
         Me.txtinput = New System.Windows.Forms.TextBox()
-        Me.lblview = New System.Windows.Forms.Label()
+        Me.lblhelp = New System.Windows.Forms.Label()
         Me.btn2 = New System.Windows.Forms.Button()
         Me.btn3 = New System.Windows.Forms.Button()
         Me.btn4 = New System.Windows.Forms.Button()
         Me.btn5 = New System.Windows.Forms.Button()
         Me.btn6 = New System.Windows.Forms.Button()
         Me.btn7 = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
+        Me.btn8 = New System.Windows.Forms.Button()
         Me.btn9 = New System.Windows.Forms.Button()
-        Me.btnsign = New System.Windows.Forms.Button()
+        Me.btnpoint = New System.Windows.Forms.Button()
         Me.btn0 = New System.Windows.Forms.Button()
         Me.btnclear = New System.Windows.Forms.Button()
         Me.btnequal = New System.Windows.Forms.Button()
@@ -57,16 +57,16 @@ Partial Class basic
         Me.KgToPoundsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DateCalculationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EXITToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ScientificModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HistoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveCalculationsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProgrammingModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeveloperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VersionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReportErrorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ModeHelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BasicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ScientificToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProgrammersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -97,16 +97,16 @@ Partial Class basic
         Me.txtinput.Text = "0"
         Me.txtinput.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'lblview
+        'lblhelp
         '
-        Me.lblview.AutoSize = True
-        Me.lblview.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
-        Me.lblview.ForeColor = System.Drawing.Color.Cornsilk
-        Me.lblview.Location = New System.Drawing.Point(107, 9)
-        Me.lblview.Name = "lblview"
-        Me.lblview.Size = New System.Drawing.Size(42, 20)
-        Me.lblview.TabIndex = 4
-        Me.lblview.Text = "Help"
+        Me.lblhelp.AutoSize = True
+        Me.lblhelp.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
+        Me.lblhelp.ForeColor = System.Drawing.Color.Cornsilk
+        Me.lblhelp.Location = New System.Drawing.Point(107, 9)
+        Me.lblhelp.Name = "lblhelp"
+        Me.lblhelp.Size = New System.Drawing.Size(42, 20)
+        Me.lblhelp.TabIndex = 4
+        Me.lblhelp.Text = "Help"
         '
         'btn2
         '
@@ -168,15 +168,15 @@ Partial Class basic
         Me.btn7.Text = " 7"
         Me.btn7.UseVisualStyleBackColor = True
         '
-        'Button8
+        'btn8
         '
-        Me.Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!)
-        Me.Button8.Location = New System.Drawing.Point(100, 317)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(43, 39)
-        Me.Button8.TabIndex = 12
-        Me.Button8.Text = " 8"
-        Me.Button8.UseVisualStyleBackColor = True
+        Me.btn8.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!)
+        Me.btn8.Location = New System.Drawing.Point(100, 317)
+        Me.btn8.Name = "btn8"
+        Me.btn8.Size = New System.Drawing.Size(43, 39)
+        Me.btn8.TabIndex = 12
+        Me.btn8.Text = " 8"
+        Me.btn8.UseVisualStyleBackColor = True
         '
         'btn9
         '
@@ -188,15 +188,15 @@ Partial Class basic
         Me.btn9.Text = " 9"
         Me.btn9.UseVisualStyleBackColor = True
         '
-        'btnsign
+        'btnpoint
         '
-        Me.btnsign.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!)
-        Me.btnsign.Location = New System.Drawing.Point(23, 386)
-        Me.btnsign.Name = "btnsign"
-        Me.btnsign.Size = New System.Drawing.Size(43, 39)
-        Me.btnsign.TabIndex = 14
-        Me.btnsign.Text = " ."
-        Me.btnsign.UseVisualStyleBackColor = True
+        Me.btnpoint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!)
+        Me.btnpoint.Location = New System.Drawing.Point(23, 386)
+        Me.btnpoint.Name = "btnpoint"
+        Me.btnpoint.Size = New System.Drawing.Size(43, 39)
+        Me.btnpoint.TabIndex = 14
+        Me.btnpoint.Text = " ."
+        Me.btnpoint.UseVisualStyleBackColor = True
         '
         'btn0
         '
@@ -369,18 +369,18 @@ Partial Class basic
         Me.EXITToolStripMenuItem.Size = New System.Drawing.Size(205, 24)
         Me.EXITToolStripMenuItem.Text = "EXIT"
         '
-        'ScientificModeToolStripMenuItem
+        'EditToolStripMenuItem
         '
-        Me.ScientificModeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HistoryToolStripMenuItem, Me.PasteToolStripMenuItem, Me.SaveCalculationsToolStripMenuItem})
-        Me.ScientificModeToolStripMenuItem.Name = "ScientificModeToolStripMenuItem"
-        Me.ScientificModeToolStripMenuItem.Size = New System.Drawing.Size(46, 23)
-        Me.ScientificModeToolStripMenuItem.Text = "Edit"
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.SaveCalculationsToolStripMenuItem})
+        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
+        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(46, 23)
+        Me.EditToolStripMenuItem.Text = "Edit"
         '
-        'HistoryToolStripMenuItem
+        'CopyToolStripMenuItem
         '
-        Me.HistoryToolStripMenuItem.Name = "HistoryToolStripMenuItem"
-        Me.HistoryToolStripMenuItem.Size = New System.Drawing.Size(196, 24)
-        Me.HistoryToolStripMenuItem.Text = "Copy"
+        Me.CopyToolStripMenuItem.Name = "CopyToolStripMenuItem"
+        Me.CopyToolStripMenuItem.Size = New System.Drawing.Size(196, 24)
+        Me.CopyToolStripMenuItem.Text = "Copy"
         '
         'PasteToolStripMenuItem
         '
@@ -394,12 +394,12 @@ Partial Class basic
         Me.SaveCalculationsToolStripMenuItem.Size = New System.Drawing.Size(196, 24)
         Me.SaveCalculationsToolStripMenuItem.Text = "Save Calculations "
         '
-        'ProgrammingModeToolStripMenuItem
+        'AboutToolStripMenuItem
         '
-        Me.ProgrammingModeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeveloperToolStripMenuItem, Me.VersionToolStripMenuItem})
-        Me.ProgrammingModeToolStripMenuItem.Name = "ProgrammingModeToolStripMenuItem"
-        Me.ProgrammingModeToolStripMenuItem.Size = New System.Drawing.Size(59, 23)
-        Me.ProgrammingModeToolStripMenuItem.Text = "About"
+        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeveloperToolStripMenuItem, Me.VersionToolStripMenuItem})
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(59, 23)
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'DeveloperToolStripMenuItem
         '
@@ -416,7 +416,7 @@ Partial Class basic
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VIEWToolStripMenuItem, Me.ScientificModeToolStripMenuItem, Me.ProgrammingModeToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VIEWToolStripMenuItem, Me.EditToolStripMenuItem, Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(383, 27)
@@ -425,17 +425,17 @@ Partial Class basic
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReportErrorToolStripMenuItem, Me.ReportErrorToolStripMenuItem1, Me.ExitToolStripMenuItem2})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModeHelpToolStripMenuItem, Me.ReportErrorToolStripMenuItem1, Me.ExitToolStripMenuItem2})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(51, 23)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'ReportErrorToolStripMenuItem
+        'ModeHelpToolStripMenuItem
         '
-        Me.ReportErrorToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BasicToolStripMenuItem, Me.ScientificToolStripMenuItem, Me.ProgrammersToolStripMenuItem, Me.StatisticsToolStripMenuItem1, Me.EXITToolStripMenuItem1})
-        Me.ReportErrorToolStripMenuItem.Name = "ReportErrorToolStripMenuItem"
-        Me.ReportErrorToolStripMenuItem.Size = New System.Drawing.Size(156, 24)
-        Me.ReportErrorToolStripMenuItem.Text = "Mode help"
+        Me.ModeHelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BasicToolStripMenuItem, Me.ScientificToolStripMenuItem, Me.ProgrammersToolStripMenuItem, Me.StatisticsToolStripMenuItem1, Me.EXITToolStripMenuItem1})
+        Me.ModeHelpToolStripMenuItem.Name = "ModeHelpToolStripMenuItem"
+        Me.ModeHelpToolStripMenuItem.Size = New System.Drawing.Size(156, 24)
+        Me.ModeHelpToolStripMenuItem.Text = "Mode help"
         '
         'BasicToolStripMenuItem
         '
@@ -495,16 +495,16 @@ Partial Class basic
         Me.Controls.Add(Me.btnequal)
         Me.Controls.Add(Me.btnclear)
         Me.Controls.Add(Me.btn0)
-        Me.Controls.Add(Me.btnsign)
+        Me.Controls.Add(Me.btnpoint)
         Me.Controls.Add(Me.btn9)
-        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.btn8)
         Me.Controls.Add(Me.btn7)
         Me.Controls.Add(Me.btn6)
         Me.Controls.Add(Me.btn5)
         Me.Controls.Add(Me.btn4)
         Me.Controls.Add(Me.btn3)
         Me.Controls.Add(Me.btn2)
-        Me.Controls.Add(Me.lblview)
+        Me.Controls.Add(Me.lblhelp)
         Me.Controls.Add(Me.txtinput)
         Me.Controls.Add(Me.btn1)
         Me.Name = "basic"
@@ -518,16 +518,16 @@ Partial Class basic
 
     Friend WithEvents btn1 As Button
     Friend WithEvents txtinput As TextBox
-    Friend WithEvents lblview As Label
+    Friend WithEvents lblhelp As Label
     Friend WithEvents btn2 As Button
     Friend WithEvents btn3 As Button
     Friend WithEvents btn4 As Button
     Friend WithEvents btn5 As Button
     Friend WithEvents btn6 As Button
     Friend WithEvents btn7 As Button
-    Friend WithEvents Button8 As Button
+    Friend WithEvents btn8 As Button
     Friend WithEvents btn9 As Button
-    Friend WithEvents btnsign As Button
+    Friend WithEvents btnpoint As Button
     Friend WithEvents btn0 As Button
     Friend WithEvents btnclear As Button
     Friend WithEvents btnequal As Button
@@ -546,11 +546,11 @@ Partial Class basic
     Friend WithEvents MphToKmhToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DateCalculationToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EXITToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ScientificModeToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents HistoryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SaveCalculationsToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ProgrammingModeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents DeveloperToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents VersionToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents MenuStrip1 As MenuStrip
@@ -559,7 +559,7 @@ Partial Class basic
     Friend WithEvents CmToInchesToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents KgToPoundsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ReportErrorToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ModeHelpToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents BasicToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ScientificToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ProgrammersToolStripMenuItem As ToolStripMenuItem

@@ -22,7 +22,7 @@ Public Class basic
         scientific_mode.Show()
     End Sub
 
-    Private Sub ProgrammingModeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgrammingModeToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
 
     End Sub
 
@@ -141,7 +141,7 @@ Public Class basic
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub btn8_Click(sender As Object, e As EventArgs) Handles btn8.Click
         If txtinput.Text <> "0" Then
             txtinput.Text += "8"
         Else
@@ -183,7 +183,7 @@ Public Class basic
         txtinput.Text = "0"
     End Sub
 
-    Private Sub btnsign_Click(sender As Object, e As EventArgs) Handles btnsign.Click
+    Private Sub btnpoint_Click(sender As Object, e As EventArgs) Handles btnpoint.Click
         ' At most one decimal point is allowed per entry.
         If Not txtinput.Text.Contains(".") Then
             txtinput.Text += "."
@@ -225,7 +225,7 @@ Public Class basic
         MessageBox.Show("sorry this is not available on this     ")
     End Sub
 
-    Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
+    Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
         Dim x As Decimal
         If Decimal.TryParse(txtinput.Text, x) Then
             Clipboard.SetText(x)

@@ -31,9 +31,9 @@ Public Class BasicTests
                 basic.Show()
                 Press(basic, "btn0")
                 Assert.Equal("0", Display(basic))
-                Press(basic, "btn5", "btnsign", "btnsign", "btn0", "btn2")
+                Press(basic, "btn5", "btnpoint", "btnpoint", "btn0", "btn2")
                 Assert.Equal("5.02", Display(basic))
-                Press(basic, "btnclear", "btnsign", "btn0", "btn7")
+                Press(basic, "btnclear", "btnpoint", "btn0", "btn7")
                 Assert.Equal("0.07", Display(basic))
             End Sub)
     End Sub
@@ -76,7 +76,7 @@ Public Class BasicTests
             Sub()
                 Dim basic = Forms.basic
                 basic.Show()
-                Press(basic, "Button8", "btnadd", "btn5", "btnclear")
+                Press(basic, "btn8", "btnadd", "btn5", "btnclear")
                 Assert.Equal("0", Display(basic))
                 Press(basic, "btn2", "btnequal")
                 Assert.Equal("10", Display(basic))
@@ -132,11 +132,11 @@ Public Class BasicTests
                 Dim basic = Forms.basic
                 basic.Show()
                 Press(basic, "btn9", "btn0", "btn7")
-                Menu(basic, "HistoryToolStripMenuItem")
+                Menu(basic, "CopyToolStripMenuItem")
                 Assert.Equal("907", Clipboard.GetText())
                 ' A display that holds no number copies nothing.
                 Press(basic, "btndiv", "btn0", "btnequal")
-                Menu(basic, "HistoryToolStripMenuItem")
+                Menu(basic, "CopyToolStripMenuItem")
                 Assert.Equal("907", Clipboard.GetText())
             End Sub)
     End Sub
