@@ -24,7 +24,7 @@ Partial Class scientific_mode
     Private Sub InitializeComponent()
         Me.btnadd = New System.Windows.Forms.Button()
         Me.txtinput = New System.Windows.Forms.TextBox()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btn3 = New System.Windows.Forms.Button()
         Me.btn2 = New System.Windows.Forms.Button()
         Me.btnsub = New System.Windows.Forms.Button()
         Me.btn6 = New System.Windows.Forms.Button()
@@ -96,15 +96,15 @@ Partial Class scientific_mode
         Me.txtinput.Text = "0"
         Me.txtinput.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Button2
+        'btn3
         '
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!)
-        Me.Button2.Location = New System.Drawing.Point(590, 174)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(52, 47)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = " 3"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btn3.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!)
+        Me.btn3.Location = New System.Drawing.Point(590, 174)
+        Me.btn3.Name = "btn3"
+        Me.btn3.Size = New System.Drawing.Size(52, 47)
+        Me.btn3.TabIndex = 3
+        Me.btn3.Text = " 3"
+        Me.btn3.UseVisualStyleBackColor = True
         '
         'btn2
         '
@@ -569,7 +569,7 @@ Partial Class scientific_mode
         Me.Controls.Add(Me.btn6)
         Me.Controls.Add(Me.btnsub)
         Me.Controls.Add(Me.btn2)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btn3)
         Me.Controls.Add(Me.txtinput)
         Me.Controls.Add(Me.btnadd)
         Me.Controls.Add(Me.MenuStrip1)
@@ -585,7 +585,7 @@ Partial Class scientific_mode
 
     Friend WithEvents btnadd As Button
     Friend WithEvents txtinput As TextBox
-    Friend WithEvents Button2 As Button
+    Friend WithEvents btn3 As Button
     Friend WithEvents btn2 As Button
     Friend WithEvents btnsub As Button
     Friend WithEvents btn6 As Button

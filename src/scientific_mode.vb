@@ -65,7 +65,7 @@ Public Class scientific_mode
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub btn3_Click(sender As Object, e As EventArgs) Handles btn3.Click
 
         If txtinput.Text <> "0" Then
             txtinput.Text &= "3"

@@ -17,11 +17,11 @@ Public Class ScientificModeTests
             Sub()
                 Dim scientific = Forms.scientific_mode
                 scientific.Show()
-                Press(scientific, "btn6", "btnadd", "Button2", "btnequal", "btnequal")
+                Press(scientific, "btn6", "btnadd", "btn3", "btnequal", "btnequal")
                 Assert.Equal("9", Display(scientific))
                 Press(scientific, "btnsub", "btn4", "btnequal")
                 Assert.Equal("5", Display(scientific))
-                Press(scientific, "btnmulti", "Button2", "btnequal")
+                Press(scientific, "btnmulti", "btn3", "btnequal")
                 Assert.Equal("15", Display(scientific))
                 Press(scientific, "btndiv", "btn5", "btnequal")
                 Assert.Equal("3", Display(scientific))
@@ -102,14 +102,14 @@ Public Class ScientificModeTests
             Sub()
                 Dim scientific = Forms.scientific_mode
                 scientific.Show()
-                Press(scientific, "btn2", "btnpow", "BTNCE", "Button2", "btnpow")
+                Press(scientific, "btn2", "btnpow", "BTNCE", "btn3", "btnpow")
                 Assert.Equal("8", Display(scientific))
                 ' Each power starts again from its own base and exponent.
                 Press(scientific, "BTNCE", "btn5", "btnpow", "BTNCE", "btn2", "btnpow")
                 Assert.Equal("25", Display(scientific))
                 Press(scientific, "BTNCE", "btn6", "btnadd", "btn4", "btnequal", "BTNCE", "btn2", "btnpow", "BTNCE", "btn5", "btnpow")
                 Assert.Equal("32", Display(scientific))
-                Press(scientific, "btnadd", "btn2", "btnpow", "BTNCE", "Button2", "btnpow", "btnequal")
+                Press(scientific, "btnadd", "btn2", "btnpow", "BTNCE", "btn3", "btnpow", "btnequal")
                 Assert.Equal("40", Display(scientific))
             End Sub)
     End Sub
