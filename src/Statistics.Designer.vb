@@ -23,7 +23,7 @@ Partial Class Statistics
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btns1 = New System.Windows.Forms.Button()
-        Me.lbstatitsics = New System.Windows.Forms.ListBox()
+        Me.lbstatistics = New System.Windows.Forms.ListBox()
         Me.txtinput = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -38,7 +38,7 @@ Partial Class Statistics
         Me.btns2 = New System.Windows.Forms.Button()
         Me.btns3 = New System.Windows.Forms.Button()
         Me.btns4 = New System.Windows.Forms.Button()
-        Me.btn75 = New System.Windows.Forms.Button()
+        Me.btns5 = New System.Windows.Forms.Button()
         Me.btns7 = New System.Windows.Forms.Button()
         Me.btns6 = New System.Windows.Forms.Button()
         Me.btns8 = New System.Windows.Forms.Button()
@@ -68,13 +68,13 @@ Partial Class Statistics
         Me.btns1.Text = "1"
         Me.btns1.UseVisualStyleBackColor = False
         '
-        'lbstatitsics
+        'lbstatistics
         '
-        Me.lbstatitsics.FormattingEnabled = True
-        Me.lbstatitsics.Location = New System.Drawing.Point(141, 37)
-        Me.lbstatitsics.Name = "lbstatitsics"
-        Me.lbstatitsics.Size = New System.Drawing.Size(505, 95)
-        Me.lbstatitsics.TabIndex = 1
+        Me.lbstatistics.FormattingEnabled = True
+        Me.lbstatistics.Location = New System.Drawing.Point(141, 37)
+        Me.lbstatistics.Name = "lbstatistics"
+        Me.lbstatistics.Size = New System.Drawing.Size(505, 95)
+        Me.lbstatistics.TabIndex = 1
         '
         'txtinput
         '
@@ -186,17 +186,17 @@ Partial Class Statistics
         Me.btns4.Text = "4"
         Me.btns4.UseVisualStyleBackColor = False
         '
-        'btn75
+        'btns5
         '
-        Me.btn75.BackColor = System.Drawing.Color.DarkSlateBlue
-        Me.btn75.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn75.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!)
-        Me.btn75.Location = New System.Drawing.Point(141, 277)
-        Me.btn75.Name = "btn75"
-        Me.btn75.Size = New System.Drawing.Size(54, 41)
-        Me.btn75.TabIndex = 7
-        Me.btn75.Text = "5"
-        Me.btn75.UseVisualStyleBackColor = False
+        Me.btns5.BackColor = System.Drawing.Color.DarkSlateBlue
+        Me.btns5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btns5.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!)
+        Me.btns5.Location = New System.Drawing.Point(141, 277)
+        Me.btns5.Name = "btns5"
+        Me.btns5.Size = New System.Drawing.Size(54, 41)
+        Me.btns5.TabIndex = 7
+        Me.btns5.Text = "5"
+        Me.btns5.UseVisualStyleBackColor = False
         '
         'btns7
         '
@@ -377,12 +377,12 @@ Partial Class Statistics
         Me.Controls.Add(Me.btns8)
         Me.Controls.Add(Me.btns6)
         Me.Controls.Add(Me.btns7)
-        Me.Controls.Add(Me.btn75)
+        Me.Controls.Add(Me.btns5)
         Me.Controls.Add(Me.btns4)
         Me.Controls.Add(Me.btns3)
         Me.Controls.Add(Me.btns2)
         Me.Controls.Add(Me.txtinput)
-        Me.Controls.Add(Me.lbstatitsics)
+        Me.Controls.Add(Me.lbstatistics)
         Me.Controls.Add(Me.btns1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
@@ -396,7 +396,7 @@ Partial Class Statistics
     End Sub
 
     Friend WithEvents btns1 As Button
-    Friend WithEvents lbstatitsics As ListBox
+    Friend WithEvents lbstatistics As ListBox
     Friend WithEvents txtinput As TextBox
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents ViewToolStripMenuItem As ToolStripMenuItem
@@ -411,7 +411,7 @@ Partial Class Statistics
     Friend WithEvents btns2 As Button
     Friend WithEvents btns3 As Button
     Friend WithEvents btns4 As Button
-    Friend WithEvents btn75 As Button
+    Friend WithEvents btns5 As Button
     Friend WithEvents btns7 As Button
     Friend WithEvents btns6 As Button
     Friend WithEvents btns8 As Button
