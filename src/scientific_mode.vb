@@ -198,7 +198,7 @@ Public Class scientific_mode
         ' returns -Infinity for 0 and NaN for negatives. The local Num1 hides the field, so a
         ' pending operator keeps its first operand.
         Dim Num1 As Double = Val(txtinput.Text)
-        txtinput.Text = Math.Log10(Convert.ToDouble(Num1))
+        txtinput.Text = Math.Log10(Num1)
     End Sub
 
     Private Sub btntan_Click(sender As Object, e As EventArgs) Handles btntan.Click
@@ -209,29 +209,29 @@ Public Class scientific_mode
             MessageBox.Show("asymptote")
             txtinput.Text = "asympotote"
         Else
-            txtinput.Text = Math.Tan(Convert.ToDouble(Num1))
+            txtinput.Text = Math.Tan(Num1)
         End If
 
     End Sub
 
     Private Sub btnsqrtt_Click(sender As Object, e As EventArgs) Handles btnsqrtt.Click
         Dim Num1 As Double = Val(txtinput.Text)
-        txtinput.Text = Math.Sqrt(Convert.ToDouble(Num1))
+        txtinput.Text = Math.Sqrt(Num1)
     End Sub
 
     Private Sub btnsin_Click(sender As Object, e As EventArgs) Handles btnsin.Click
         Dim Num1 As Double = Val(txtinput.Text)
-        txtinput.Text = Math.Sin(Convert.ToDouble(Num1))
+        txtinput.Text = Math.Sin(Num1)
     End Sub
 
     Private Sub btncos_Click(sender As Object, e As EventArgs) Handles btncos.Click
         Dim Num1 As Double = Val(txtinput.Text)
-        txtinput.Text = Math.Cos(Convert.ToDouble(Num1))
+        txtinput.Text = Math.Cos(Num1)
     End Sub
 
     Private Sub btnln_Click(sender As Object, e As EventArgs) Handles btnln.Click
         Dim Num1 As Double = Val(txtinput.Text)
-        txtinput.Text = Math.Log(Convert.ToDouble(Num1))
+        txtinput.Text = Math.Log(Num1)
     End Sub
 
     Private Sub btnx_Click(sender As Object, e As EventArgs) Handles btnx.Click
@@ -280,11 +280,11 @@ Public Class scientific_mode
         Else
             If Num2 = 0 Then
                 Num2 = Val(txtinput.Text)
-                txtinput.Text = Math.Pow(Convert.ToDouble(Power_base), Convert.ToDouble(Num2))
+                txtinput.Text = Math.Pow(Power_base, Convert.ToDouble(Num2))
             Else
-                txtinput.Text = Math.Pow(Convert.ToDouble(Power_base), Convert.ToDouble(Num2))
+                txtinput.Text = Math.Pow(Power_base, Convert.ToDouble(Num2))
             End If
-            txtinput.Text = Math.Pow(Convert.ToDouble(Power_base), Convert.ToDouble(Num2))
+            txtinput.Text = Math.Pow(Power_base, Convert.ToDouble(Num2))
             Power_selector = False
         End If
     End Sub
